@@ -1,0 +1,40 @@
+Imports System.IO
+
+Public Class frmFov
+    Dim params(-1) As String
+    Dim values(-1) As String
+    Private Sub frmFov_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim configDir As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal) & "\BFBC2\"
+        Dim sr As StreamReader = File.OpenText(configDir & "settings.ini")
+        Dim s As String
+        ' The first line is read and dropped, so it is never parsed as a setting.
+        s = sr.ReadLine()
+        While sr.EndOfStream = False
+            s = sr.ReadLine()
+            If s.Length = 0 OrElse s.Substring(0, 1) = "[" Then
+                'heading, ignor it
+            Else
+                'read
+                ReDim Preserve params(params.GetUpperBound(0) + 1)
+                ReDim Preserve values(values.GetUpperBound(0) + 1)
+                params(params.GetUpperBound(0)) = s.Split("=")(0)
+                values(values.GetUpperBound(0)) = s.Split("=")(1)
+            End If
+        End While
+        sr.Close()
+        boxWidth.Text = getValue("Width")
+        boxHeight.Text = getValue("Height")
+        boxFov.Text = getValue("Fov")
+    End Sub
+    Private Function getValue(ByVal findparam As String) As String
+        Dim idx As Integer
+        For idx = 0 To params.GetUpperBound(0)
+            If params(idx) = findparam Then
+                Exit For
+            End If
+        Next
+        ' If findparam is absent, idx ends one past the last index and this throws. Matching is
+        ' exact, with no trimming or case folding.
+        Return values(idx)
+    End Function
+End Class
