@@ -37,4 +37,10 @@ Public Class frmFov
         ' exact, with no trimming or case folding.
         Return values(idx)
     End Function
+    Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click
+        ' The game's Fov is the vertical field of view: HFOV = 2 * atan(tan(Fov / 2) * Width / Height).
+        Dim vertical As Double = CDbl(boxFov.Text) * Math.PI / 180
+        Dim horizontal As Double = 2 * Math.Atan(Math.Tan(vertical / 2) * CDbl(boxWidth.Text) / CDbl(boxHeight.Text))
+        boxHFov.Text = CStr(Math.Round(horizontal * 180 / Math.PI, 2))
+    End Sub
 End Class
