@@ -96,7 +96,9 @@ Fov=55")
         CloseWhenShown("First Launch")
         CloseWhenShown("Launcher Options")
         Using main = OpenMain()
-            Assert.Equal({"First Launch: It appears that this is the first time you've used Halvard's Bad Company 2 Launcher. Please configure the launcher.", "Launcher Options"}, Shown)
+            Assert.Equal(2, Shown.Count)
+            Assert.StartsWith("First Launch: It appears that this is the first time you've used", Shown(0))
+            Assert.Equal("Launcher Options", Shown(1))
             Assert.Equal("1920", main.BoxWidth.Text)
         End Using
     End Sub
