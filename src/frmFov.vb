@@ -5,23 +5,24 @@ Public Class frmFov
     Dim values(-1) As String
     Private Sub frmFov_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim configDir As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal) & "\BFBC2\"
-        Dim sr As StreamReader = File.OpenText(configDir & "settings.ini")
-        Dim s As String
-        ' The first line is read and dropped, so it is never parsed as a setting.
-        s = sr.ReadLine()
-        While sr.EndOfStream = False
+        ' A missing settings.ini, or a missing BFBC2 folder, reads as an empty file.
+        Using sr As StreamReader = If(File.Exists(configDir & "settings.ini"), File.OpenText(configDir & "settings.ini"), StreamReader.Null)
+            Dim s As String
+            ' The first line is read and dropped, so it is never parsed as a setting.
             s = sr.ReadLine()
-            If s.Length = 0 OrElse s.Substring(0, 1) = "[" Then
-                'heading, ignor it
-            Else
-                'read
-                ReDim Preserve params(params.GetUpperBound(0) + 1)
-                ReDim Preserve values(values.GetUpperBound(0) + 1)
-                params(params.GetUpperBound(0)) = s.Split("=")(0)
-                values(values.GetUpperBound(0)) = s.Split("=")(1)
-            End If
-        End While
-        sr.Close()
+            While sr.EndOfStream = False
+                s = sr.ReadLine()
+                If Not s.Contains("=") OrElse s.Substring(0, 1) = "[" Then
+                    'heading, blank line or other line with no "=", ignore it
+                Else
+                    'read
+                    ReDim Preserve params(params.GetUpperBound(0) + 1)
+                    ReDim Preserve values(values.GetUpperBound(0) + 1)
+                    params(params.GetUpperBound(0)) = s.Split("=")(0)
+                    values(values.GetUpperBound(0)) = s.Split("=")(1)
+                End If
+            End While
+        End Using
         boxWidth.Text = getValue("Width")
         boxHeight.Text = getValue("Height")
         boxFov.Text = getValue("Fov")
@@ -33,8 +34,9 @@ Public Class frmFov
                 Exit For
             End If
         Next
-        ' If findparam is absent, idx ends one past the last index and this throws. Matching is
-        ' exact, with no trimming or case folding.
+        ' An absent findparam gives Nothing, an empty box. Matching is exact, with no trimming or
+        ' case folding.
+        If idx > params.GetUpperBound(0) Then Return Nothing
         Return values(idx)
     End Function
     Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click

@@ -210,5 +210,16 @@ Fov=55")
             fov.btnCalculate.PerformClick()
             Assert.Equal("102.45", fov.boxHFov.Text)
         End Using
+        ' A blank line, a comment line and a missing key; then no settings.ini at all.
+        File.WriteAllText(Path.Combine(Docs, "settings.ini"), "[WindowSettings]" & vbLf & "Width=1280" & vbLf & vbLf & "; a comment" & vbLf & "Height=720")
+        Using fov As New BC2Launcher.frmFov()
+            fov.Show()
+            Assert.Equal({"1280", "720", ""}, {fov.boxWidth.Text, fov.boxHeight.Text, fov.boxFov.Text})
+        End Using
+        Directory.Delete(Docs, True)
+        Using fov As New BC2Launcher.frmFov()
+            fov.Show()
+            Assert.Equal({"", "", ""}, {fov.boxWidth.Text, fov.boxHeight.Text, fov.boxFov.Text})
+        End Using
     End Sub
 End Class
