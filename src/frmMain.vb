@@ -135,8 +135,9 @@ Public Class frmMain
             End If
             j += 1
         End While
-        ' If findparam is absent, j ends one past the last index and this throws
-        ' IndexOutOfRangeException. With duplicate keys the first one wins.
+        ' An absent findparam gives Nothing: an empty box, or 0 on a slider. With duplicate keys
+        ' the first one wins.
+        If j > params.GetUpperBound(0) Then Return Nothing
         Return values(j)
     End Function
     Private Function getValueL(ByVal findparam As String) As String
@@ -152,62 +153,62 @@ Public Class frmMain
     End Function
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 		Dim path As String = Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments) & "\BFBC2\"
-		' Opened before the launcher.ini check, so a missing settings.ini throws here, before the
-		' first-launch dialog can appear.
-		Dim fs As StreamReader = File.OpenText(path & "settings.ini")
-        Dim lc As String = (path & "launcher.ini")
+		' A missing settings.ini, or a missing BFBC2 folder, reads as an empty file, and the
+		' first-launch dialog still appears.
+		Using fs As StreamReader = If(File.Exists(path & "settings.ini"), File.OpenText(path & "settings.ini"), StreamReader.Null)
+            Dim lc As String = (path & "launcher.ini")
 
-        If Not File.Exists(lc) Then
-            MessageBox.Show("It appears that this is the first time you've used Halvard's Bad Company 2 Launcher. Please configure the launcher.", "First Launch")
-            frmOptions.ShowDialog()
-        End If
-
-        Dim fileReader As String
-        ' The first line is discarded, on the assumption that it is a section header.
-        fileReader = fs.ReadLine()
-        While Not fs.EndOfStream
-            fileReader = fs.ReadLine()
-            ' Each line must be non-empty and contain "=", or Substring or the index (1) throws.
-            ' Text after a second "=" is dropped.
-            If fileReader.Substring(0, 1) <> "[" Then
-                ' params and values grow together, so one index pairs a key with its value. Both
-                ' start empty with an upper bound of -1, so the first ReDim gives length 1.
-                ReDim Preserve params(params.GetUpperBound(0) + 1)
-                ReDim Preserve values(values.GetUpperBound(0) + 1)
-                params(params.GetUpperBound(0)) = fileReader.Split(CChar("="))(0)
-                values(values.GetUpperBound(0)) = fileReader.Split(CChar("="))(1)
+            If Not File.Exists(lc) Then
+                MessageBox.Show("It appears that this is the first time you've used Halvard's Bad Company 2 Launcher. Please configure the launcher.", "First Launch")
+                frmOptions.ShowDialog()
             End If
-        End While
 
-        BoxWidth.Text = getValue("Width")
-		boxHeight.Text = getValue("Height")
-		boxRefresh.Text = getValue("RefreshRate")
-		boxFOV.Text = getValue("Fov")
-		comboVsync.Text = getValue("VSync")
-		comboFS.Text = getValue("Fullscreen")
-		comboDX.Text = getValue("DxVersion")
-		comboSQ.Text = getValue("Quality")
-		comboVOIP.Text = getValue("VoipEnable")
-		boxSpeakers.Text = getValue("SpeakerCount")
-		comboMainQuality.Text = getValue("MainQuality")
-		comboEffects.Text = getValue("Effects")
-		comboSoldiers.Text = getValue("Soldiers")
-		comboVehicles.Text = getValue("Vehicles")
-		comboOvergrowth.Text = getValue("Overgrowth")
-		comboUndergrowth.Text = getValue("Undergrowth")
-		comboStatic.Text = getValue("StaticObjects")
-		comboTerrain.Text = getValue("Terrain")
-		comboShadows.Text = getValue("Shadows")
-		comboBloom.Text = getValue("Bloom")
-		comboHSAO.Text = getValue("HSAO")
-        comboWater.Text = getValue("Water")
-        comboTextures.Text = getValue("Texture")
-        comboDetails.Text = getValue("Detail")
-        Dim dxV As String = getValue("RenderAheadLimit")
-        ' A TrackBar throws if the value is outside its range, 0..6 here and 0..4 for slideAF
-        ' below.
-        slideAA.Value = CInt(getValue("MSAA"))
-        slideAF.Value = CInt(getValue("Aniso"))
-        fs.Close()
+            Dim fileReader As String
+            ' The first line is discarded, on the assumption that it is a section header.
+            fileReader = fs.ReadLine()
+            While Not fs.EndOfStream
+                fileReader = fs.ReadLine()
+                ' Lines with no "=", blank and comment lines among them, are skipped. Text after
+                ' a second "=" is dropped.
+                If fileReader.Contains("=") AndAlso fileReader.Substring(0, 1) <> "[" Then
+                    ' params and values grow together, so one index pairs a key with its value. Both
+                    ' start empty with an upper bound of -1, so the first ReDim gives length 1.
+                    ReDim Preserve params(params.GetUpperBound(0) + 1)
+                    ReDim Preserve values(values.GetUpperBound(0) + 1)
+                    params(params.GetUpperBound(0)) = fileReader.Split(CChar("="))(0)
+                    values(values.GetUpperBound(0)) = fileReader.Split(CChar("="))(1)
+                End If
+            End While
+
+            BoxWidth.Text = getValue("Width")
+			boxHeight.Text = getValue("Height")
+			boxRefresh.Text = getValue("RefreshRate")
+			boxFOV.Text = getValue("Fov")
+			comboVsync.Text = getValue("VSync")
+			comboFS.Text = getValue("Fullscreen")
+			comboDX.Text = getValue("DxVersion")
+			comboSQ.Text = getValue("Quality")
+			comboVOIP.Text = getValue("VoipEnable")
+			boxSpeakers.Text = getValue("SpeakerCount")
+			comboMainQuality.Text = getValue("MainQuality")
+			comboEffects.Text = getValue("Effects")
+			comboSoldiers.Text = getValue("Soldiers")
+			comboVehicles.Text = getValue("Vehicles")
+			comboOvergrowth.Text = getValue("Overgrowth")
+			comboUndergrowth.Text = getValue("Undergrowth")
+			comboStatic.Text = getValue("StaticObjects")
+			comboTerrain.Text = getValue("Terrain")
+			comboShadows.Text = getValue("Shadows")
+			comboBloom.Text = getValue("Bloom")
+			comboHSAO.Text = getValue("HSAO")
+            comboWater.Text = getValue("Water")
+            comboTextures.Text = getValue("Texture")
+            comboDetails.Text = getValue("Detail")
+            Dim dxV As String = getValue("RenderAheadLimit")
+            ' A TrackBar throws if the value is outside its range, 0..6 here and 0..4 for slideAF
+            ' below.
+            slideAA.Value = CInt(getValue("MSAA"))
+            slideAF.Value = CInt(getValue("Aniso"))
+		End Using
 	End Sub
 End Class

@@ -89,6 +89,12 @@ Fov=55")
                           main.comboHSAO.Text, main.comboWater.Text, main.comboTextures.Text, main.comboDetails.Text})
             Assert.Equal({3, 1}, {main.slideAA.Value, main.slideAF.Value})
         End Using
+        ' A blank line, a comment line and missing keys, among them a slider's.
+        File.WriteAllText(Path.Combine(Docs, "settings.ini"), "[WindowSettings]" & vbLf & "Width=1280" & vbLf & vbLf & "; a comment" & vbLf & "Height=720")
+        Using main = OpenMain()
+            Assert.Equal({"1280", "720", ""}, {main.BoxWidth.Text, main.boxHeight.Text, main.boxFOV.Text})
+            Assert.Equal({0, 0}, {main.slideAA.Value, main.slideAF.Value})
+        End Using
     End Sub
 
     <Fact>
@@ -100,6 +106,14 @@ Fov=55")
             Assert.StartsWith("First Launch: It appears that this is the first time you've used", Shown(0))
             Assert.Equal("Launcher Options", Shown(1))
             Assert.Equal("1920", main.BoxWidth.Text)
+        End Using
+        ' No BFBC2 folder at all: the same two windows, and empty settings.
+        Directory.Delete(Docs, True)
+        CloseWhenShown("First Launch")
+        CloseWhenShown("Launcher Options")
+        Using main = OpenMain()
+            Assert.Equal(4, Shown.Count)
+            Assert.Equal("", main.BoxWidth.Text)
         End Using
     End Sub
 
