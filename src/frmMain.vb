@@ -13,22 +13,22 @@ Public Class frmMain
 			MessageBox.Show("Please click on 'Launcher Options' first!", "Error")
 		ElseIf File.Exists(lc) Then
 			Dim fileReader As String
-			Dim fs As StreamReader = File.OpenText(lc)
-			fileReader = fs.ReadLine()
-			' Reset on every click so repeated launches do not append duplicate keys.
-			paramsL = New String() {}
-			valuesL = New String() {}
-			While Not fs.EndOfStream
+			Using fs As StreamReader = File.OpenText(lc)
 				fileReader = fs.ReadLine()
-				' Same line rules as in frmMain_Load: non-empty and containing "=".
-				If fileReader.Substring(0, 1) <> "[" Then
-					ReDim Preserve paramsL(paramsL.GetUpperBound(0) + 1)
-					ReDim Preserve valuesL(valuesL.GetUpperBound(0) + 1)
-					paramsL(paramsL.GetUpperBound(0)) = fileReader.Split(CChar("="))(0)
-					valuesL(valuesL.GetUpperBound(0)) = fileReader.Split(CChar("="))(1)
-				End If
-			End While
-			fs.Close()
+				' Reset on every click so repeated launches do not append duplicate keys.
+				paramsL = New String() {}
+				valuesL = New String() {}
+				While Not fs.EndOfStream
+					fileReader = fs.ReadLine()
+					' Same line rules as in frmMain_Load: non-empty and containing "=".
+					If fileReader.Contains("=") AndAlso fileReader.Substring(0, 1) <> "[" Then
+						ReDim Preserve paramsL(paramsL.GetUpperBound(0) + 1)
+						ReDim Preserve valuesL(valuesL.GetUpperBound(0) + 1)
+						paramsL(paramsL.GetUpperBound(0)) = fileReader.Split(CChar("="))(0)
+						valuesL(valuesL.GetUpperBound(0)) = fileReader.Split(CChar("="))(1)
+					End If
+				End While
+			End Using
 			Dim type As String = getValueL("Type")
 			' type is compared as a number, so a non-numeric value throws InvalidCastException.
 			' Any value other than 0, 1 or 2 starts nothing.

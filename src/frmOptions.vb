@@ -162,7 +162,7 @@ Public Class frmOptions
             ' at the key lines.
             Do While sr.EndOfStream <> True
                 input = sr.ReadLine
-                If input.Substring(0, 1) <> "[" Then
+                If input.Contains("=") AndAlso input.Substring(0, 1) <> "[" Then
                     ' params and values grow together, one element per key line, so params(i) is
                     ' always the key for values(i). Starting from {} (upper bound -1), the first
                     ' pass makes one element each.

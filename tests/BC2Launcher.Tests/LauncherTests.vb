@@ -132,6 +132,7 @@ Fov=55")
         End Using
         Assert.Equal({"Success: Launcher options successfully saved!"}, Shown)
         Assert.Equal({"[LauncherSettings]", "Type=1", "Exe=" & Stub}, File.ReadAllLines(Path.Combine(Docs, "launcher.ini")))
+        File.AppendAllText(Path.Combine(Docs, "launcher.ini"), vbLf & vbLf) ' a blank line, skipped
         Using options As New BC2Launcher.frmOptions()
             options.Show()
             Assert.True(options.chkSteam.Checked)
@@ -181,6 +182,7 @@ Fov=55")
                     options.Show()
                     SaveOptions({options.chkRetail, options.chkSteam, options.chkEADM}(type), {options.boxRetail, options.boxSteam, options.boxEADM}(type), options)
                 End Using
+                File.AppendAllText(Path.Combine(Docs, "launcher.ini"), vbLf & vbLf) ' a blank line, skipped
                 main.btnLaunch.PerformClick()
                 Dim deadline = DateTime.Now.AddSeconds(10)
                 While (Not File.Exists(Log) OrElse File.ReadAllLines(Log).Length <= type) AndAlso DateTime.Now < deadline
