@@ -61,7 +61,8 @@ Public Class frmMain
 		Dim documents As String = Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments) & "\BFBC2\"
 		Dim s As String = (documents & "settings.ini")
 		' The file is overwritten with only the keys below, and any other keys it held are lost.
-		' The BFBC2 folder must already exist.
+		' The BFBC2 folder is made first if it is missing.
+		Directory.CreateDirectory(documents)
 		Using outputFile As New StreamWriter(s)
 			outputFile.Write("[WindowSettings]")
 			outputFile.WriteLine()

@@ -82,8 +82,9 @@ Public Class frmOptions
             LauncherPath = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\BFBC2\"
             launcherfile = LauncherPath & "launcher.ini"
 
-            ' StreamWriter overwrites any existing launcher.ini. It does not create the BFBC2
-            ' folder, so the folder must already exist.
+            ' StreamWriter overwrites any existing launcher.ini. The BFBC2 folder is made first
+            ' if it is missing.
+            Directory.CreateDirectory(LauncherPath)
             Using sw As StreamWriter = New StreamWriter(launcherfile)
                 If chkRetail.Checked = True Then
                     ' File layout is the header, then Type=N, then Exe=path, with no newline after

@@ -119,6 +119,7 @@ Fov=55")
 
     <Fact>
     Public Sub LauncherOptions_OneTypeAtATime_SavedAndShownAgain()
+        Directory.Delete(Docs, True) ' Save makes the missing BFBC2 folder
         Using options As New BC2Launcher.frmOptions()
             options.Show()
             options.chkRetail.Checked = True
@@ -161,6 +162,7 @@ Fov=55")
             main.BoxWidth.Text = "2560"
             main.comboShadows.Text = "low"
             main.slideAA.Value = 6
+            Directory.Delete(Docs, True) ' Save makes the missing BFBC2 folder
             CloseWhenShown("Success")
             main.btnSave.PerformClick()
         End Using
