@@ -149,7 +149,7 @@ Public Class frmMain
             End If
             j += 1
         End While
-        ' Same rule as getValue: a missing key throws, and the first duplicate wins.
+        ' Unlike getValue, a missing key throws here; the first duplicate wins.
         Return valuesL(j)
     End Function
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
