@@ -34,19 +34,16 @@ Public Class frmMain
 			' Any value other than 0, 1 or 2 starts nothing.
 			If type = 0 Then
 				Dim client As New Process()
-				Dim path1 As String = getValueL("Exe")
-				client.StartInfo.FileName = path1
+				client.StartInfo.FileName = getValueL("Exe")
 				client.Start()
 			ElseIf type = 1 Then
 				Dim client As New ProcessStartInfo()
-				Dim path1 As String = getValueL("Exe")
-				client.FileName = path1
+				client.FileName = getValueL("Exe")
 				client.Arguments = "-applaunch 24960"
 				Process.Start(client)
 			ElseIf type = 2 Then
 				Dim client As New ProcessStartInfo()
-				Dim path1 As String = getValueL("Exe")
-				client.FileName = path1
+				client.FileName = getValueL("Exe")
 				client.Arguments = "-eadcommand:?cmd=agent_task_add&taskId=TASK_LAUNCH_VAULT&allowDuplicates=1"
 				Process.Start(client)
 			End If
@@ -106,7 +103,7 @@ Public Class frmMain
 			outputFile.WriteLine()
 			outputFile.Write("HSAO=" & comboHSAO.Text)
 			outputFile.WriteLine()
-			outputFile.Write("MSAA=" & CStr(slideAA.Value))
+			outputFile.Write("MSAA=" & slideAA.Value)
 			outputFile.WriteLine()
 			outputFile.Write("Water=" & comboWater.Text)
 			outputFile.WriteLine()
@@ -116,7 +113,7 @@ Public Class frmMain
 			outputFile.WriteLine()
 			outputFile.Write("DxVersion=" & comboDX.Text)
 			outputFile.WriteLine()
-			outputFile.Write("Aniso=" & CStr(slideAF.Value))
+			outputFile.Write("Aniso=" & slideAF.Value)
 			outputFile.WriteLine()
 			outputFile.Write("Detail=" & comboDetails.Text)
 			outputFile.WriteLine()
@@ -205,7 +202,6 @@ Public Class frmMain
             comboWater.Text = getValue("Water")
             comboTextures.Text = getValue("Texture")
             comboDetails.Text = getValue("Detail")
-            Dim dxV As String = getValue("RenderAheadLimit")
             ' A TrackBar throws if the value is outside its range, 0..6 here and 0..4 for slideAF
             ' below.
             slideAA.Value = CInt(getValue("MSAA"))
