@@ -7,25 +7,25 @@ Public Class frmMain
 
 	Private Sub btnLaunch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLaunch.Click
 		Dim path As String = Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments) & "\BFBC2\"
-		Dim lc As String = (path & "launcher.ini")
+		Dim launcherFile As String = path & "launcher.ini"
 
-		If Not File.Exists(lc) Then
+		If Not File.Exists(launcherFile) Then
 			MessageBox.Show("Please click on 'Launcher Options' first!", "Error")
-		ElseIf File.Exists(lc) Then
-			Dim fileReader As String
-			Using fs As StreamReader = File.OpenText(lc)
-				fileReader = fs.ReadLine()
+		ElseIf File.Exists(launcherFile) Then
+			Dim line As String
+			Using fs As StreamReader = File.OpenText(launcherFile)
+				line = fs.ReadLine()
 				' Reset on every click so repeated launches do not append duplicate keys.
 				paramsL = New String() {}
 				valuesL = New String() {}
 				While Not fs.EndOfStream
-					fileReader = fs.ReadLine()
+					line = fs.ReadLine()
 					' Same line rules as in frmMain_Load: non-empty and containing "=".
-					If fileReader.Contains("=") AndAlso fileReader.Substring(0, 1) <> "[" Then
+					If line.Contains("=") AndAlso line.Substring(0, 1) <> "[" Then
 						ReDim Preserve paramsL(paramsL.GetUpperBound(0) + 1)
 						ReDim Preserve valuesL(valuesL.GetUpperBound(0) + 1)
-						paramsL(paramsL.GetUpperBound(0)) = fileReader.Split(CChar("="))(0)
-						valuesL(valuesL.GetUpperBound(0)) = fileReader.Split(CChar("="))(1)
+						paramsL(paramsL.GetUpperBound(0)) = line.Split(CChar("="))(0)
+						valuesL(valuesL.GetUpperBound(0)) = line.Split(CChar("="))(1)
 					End If
 				End While
 			End Using
@@ -37,15 +37,15 @@ Public Class frmMain
 				client.StartInfo.FileName = getValueL("Exe")
 				client.Start()
 			ElseIf type = 1 Then
-				Dim client As New ProcessStartInfo()
-				client.FileName = getValueL("Exe")
-				client.Arguments = "-applaunch 24960"
-				Process.Start(client)
+				Dim startInfo As New ProcessStartInfo()
+				startInfo.FileName = getValueL("Exe")
+				startInfo.Arguments = "-applaunch 24960"
+				Process.Start(startInfo)
 			ElseIf type = 2 Then
-				Dim client As New ProcessStartInfo()
-				client.FileName = getValueL("Exe")
-				client.Arguments = "-eadcommand:?cmd=agent_task_add&taskId=TASK_LAUNCH_VAULT&allowDuplicates=1"
-				Process.Start(client)
+				Dim startInfo As New ProcessStartInfo()
+				startInfo.FileName = getValueL("Exe")
+				startInfo.Arguments = "-eadcommand:?cmd=agent_task_add&taskId=TASK_LAUNCH_VAULT&allowDuplicates=1"
+				Process.Start(startInfo)
 			End If
 		End If
 	End Sub
@@ -55,12 +55,12 @@ Public Class frmMain
 	End Sub
 
 	Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-		Dim documents As String = Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments) & "\BFBC2\"
-		Dim s As String = (documents & "settings.ini")
+		Dim path As String = Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments) & "\BFBC2\"
+		Dim settingsFile As String = path & "settings.ini"
 		' The file is overwritten with only the keys below, and any other keys it held are lost.
 		' The BFBC2 folder is made first if it is missing.
-		Directory.CreateDirectory(documents)
-		Using outputFile As New StreamWriter(s)
+		Directory.CreateDirectory(path)
+		Using outputFile As New StreamWriter(settingsFile)
 			outputFile.Write("[WindowSettings]")
 			outputFile.WriteLine()
 			outputFile.Write("Width=" & BoxWidth.Text)
@@ -154,27 +154,27 @@ Public Class frmMain
 		' A missing settings.ini, or a missing BFBC2 folder, reads as an empty file, and the
 		' first-launch dialog still appears.
 		Using fs As StreamReader = If(File.Exists(path & "settings.ini"), File.OpenText(path & "settings.ini"), StreamReader.Null)
-            Dim lc As String = (path & "launcher.ini")
+            Dim launcherFile As String = path & "launcher.ini"
 
-            If Not File.Exists(lc) Then
+            If Not File.Exists(launcherFile) Then
                 MessageBox.Show("It appears that this is the first time you've used Halvard's Bad Company 2 Launcher. Please configure the launcher.", "First Launch")
                 frmOptions.ShowDialog()
             End If
 
-            Dim fileReader As String
+            Dim line As String
             ' The first line is discarded, on the assumption that it is a section header.
-            fileReader = fs.ReadLine()
+            line = fs.ReadLine()
             While Not fs.EndOfStream
-                fileReader = fs.ReadLine()
+                line = fs.ReadLine()
                 ' Lines with no "=", blank and comment lines among them, are skipped. Text after
                 ' a second "=" is dropped.
-                If fileReader.Contains("=") AndAlso fileReader.Substring(0, 1) <> "[" Then
+                If line.Contains("=") AndAlso line.Substring(0, 1) <> "[" Then
                     ' params and values grow together, so one index pairs a key with its value. Both
                     ' start empty with an upper bound of -1, so the first ReDim gives length 1.
                     ReDim Preserve params(params.GetUpperBound(0) + 1)
                     ReDim Preserve values(values.GetUpperBound(0) + 1)
-                    params(params.GetUpperBound(0)) = fileReader.Split(CChar("="))(0)
-                    values(values.GetUpperBound(0)) = fileReader.Split(CChar("="))(1)
+                    params(params.GetUpperBound(0)) = line.Split(CChar("="))(0)
+                    values(values.GetUpperBound(0)) = line.Split(CChar("="))(1)
                 End If
             End While
 
