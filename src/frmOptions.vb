@@ -119,24 +119,18 @@ Public Class frmOptions
     End Sub
 
     Private Sub btnBrowseRetail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseRetail.Click
-        Dim retail As String
-
         Dim chooser As New OpenFileDialog()
         If chooser.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            retail = chooser.FileName
-            boxRetail.Text = retail
+            boxRetail.Text = chooser.FileName
 
         End If
 
     End Sub
 
     Private Sub btnBrowseSteam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseSteam.Click
-        Dim steam As String
-
         Dim chooser As New OpenFileDialog()
         If chooser.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            steam = chooser.FileName
-            boxSteam.Text = steam
+            boxSteam.Text = chooser.FileName
         End If
     End Sub
 
@@ -218,12 +212,9 @@ Public Class frmOptions
     End Function
 
     Private Sub btnBrowseEADM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowseEADM.Click
-        Dim eadm As String
-
         Dim chooser As New OpenFileDialog()
         If chooser.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            eadm = chooser.FileName
-            boxEADM.Text = eadm
+            boxEADM.Text = chooser.FileName
         End If
     End Sub
 End Class
