@@ -7,19 +7,19 @@ Public Class frmFov
         Dim configDir As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal) & "\BFBC2\"
         ' A missing settings.ini, or a missing BFBC2 folder, reads as an empty file.
         Using sr As StreamReader = If(File.Exists(configDir & "settings.ini"), File.OpenText(configDir & "settings.ini"), StreamReader.Null)
-            Dim s As String
+            Dim line As String
             ' The first line is read and dropped, so it is never parsed as a setting.
-            s = sr.ReadLine()
+            line = sr.ReadLine()
             While sr.EndOfStream = False
-                s = sr.ReadLine()
-                If Not s.Contains("=") OrElse s.Substring(0, 1) = "[" Then
+                line = sr.ReadLine()
+                If Not line.Contains("=") OrElse line.Substring(0, 1) = "[" Then
                     'heading, blank line or other line with no "=", ignore it
                 Else
                     'read
                     ReDim Preserve params(params.GetUpperBound(0) + 1)
                     ReDim Preserve values(values.GetUpperBound(0) + 1)
-                    params(params.GetUpperBound(0)) = s.Split("=")(0)
-                    values(values.GetUpperBound(0)) = s.Split("=")(1)
+                    params(params.GetUpperBound(0)) = line.Split("=")(0)
+                    values(values.GetUpperBound(0)) = line.Split("=")(1)
                 End If
             End While
         End Using
