@@ -88,7 +88,7 @@ Partial Class frmMain
 		Me.comboVehicles = New System.Windows.Forms.ComboBox
 		Me.Label4 = New System.Windows.Forms.Label
 		Me.comboSoldiers = New System.Windows.Forms.ComboBox
-		Me.boxSoldiers = New System.Windows.Forms.Label
+		Me.labelSoldiers = New System.Windows.Forms.Label
 		Me.comboEffects = New System.Windows.Forms.ComboBox
 		Me.Label3 = New System.Windows.Forms.Label
 		Me.btnOptions = New System.Windows.Forms.Button
@@ -367,7 +367,7 @@ Partial Class frmMain
 		Me.GroupBox3.Controls.Add(Me.comboVehicles)
 		Me.GroupBox3.Controls.Add(Me.Label4)
 		Me.GroupBox3.Controls.Add(Me.comboSoldiers)
-		Me.GroupBox3.Controls.Add(Me.boxSoldiers)
+		Me.GroupBox3.Controls.Add(Me.labelSoldiers)
 		Me.GroupBox3.Controls.Add(Me.comboEffects)
 		Me.GroupBox3.Controls.Add(Me.Label3)
 		Me.GroupBox3.Location = New System.Drawing.Point(260, 209)
@@ -759,14 +759,14 @@ Partial Class frmMain
 		Me.comboSoldiers.Size = New System.Drawing.Size(53, 21)
 		Me.comboSoldiers.TabIndex = 23
 		'
-		'boxSoldiers
+		'labelSoldiers
 		'
-		Me.boxSoldiers.AutoSize = True
-		Me.boxSoldiers.Location = New System.Drawing.Point(11, 89)
-		Me.boxSoldiers.Name = "boxSoldiers"
-		Me.boxSoldiers.Size = New System.Drawing.Size(44, 13)
-		Me.boxSoldiers.TabIndex = 22
-		Me.boxSoldiers.Text = "Soldiers"
+		Me.labelSoldiers.AutoSize = True
+		Me.labelSoldiers.Location = New System.Drawing.Point(11, 89)
+		Me.labelSoldiers.Name = "labelSoldiers"
+		Me.labelSoldiers.Size = New System.Drawing.Size(44, 13)
+		Me.labelSoldiers.TabIndex = 22
+		Me.labelSoldiers.Text = "Soldiers"
 		'
 		'comboEffects
 		'
@@ -880,7 +880,7 @@ Partial Class frmMain
     Friend WithEvents comboVehicles As System.Windows.Forms.ComboBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents comboSoldiers As System.Windows.Forms.ComboBox
-    Friend WithEvents boxSoldiers As System.Windows.Forms.Label
+    Friend WithEvents labelSoldiers As System.Windows.Forms.Label
     Friend WithEvents comboTextures As System.Windows.Forms.ComboBox
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents comboWater As System.Windows.Forms.ComboBox
